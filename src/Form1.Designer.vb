@@ -36,7 +36,7 @@ Partial Class Form1
         Me.CelebritiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacebookLiteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DownloadToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SocialNewsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveMoneyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -52,7 +52,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.DownloadToolStripMenuItem1, Me.SocialNewsToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.DownloadToolStripMenuItem1, Me.SaveMoneyToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(789, 28)
@@ -126,11 +126,11 @@ Partial Class Form1
         Me.DownloadToolStripMenuItem1.Size = New System.Drawing.Size(106, 24)
         Me.DownloadToolStripMenuItem1.Text = "Messenger >"
         '
-        'SocialNewsToolStripMenuItem
+        'SaveMoneyToolStripMenuItem
         '
-        Me.SocialNewsToolStripMenuItem.Name = "SocialNewsToolStripMenuItem"
-        Me.SocialNewsToolStripMenuItem.Size = New System.Drawing.Size(114, 24)
-        Me.SocialNewsToolStripMenuItem.Text = "# Save Money"
+        Me.SaveMoneyToolStripMenuItem.Name = "SaveMoneyToolStripMenuItem"
+        Me.SaveMoneyToolStripMenuItem.Size = New System.Drawing.Size(114, 24)
+        Me.SaveMoneyToolStripMenuItem.Text = "# Save Money"
         '
         'Form1
         '
@@ -154,7 +154,7 @@ Partial Class Form1
     Friend WithEvents WebBrowser1 As WebBrowser
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents FacebookToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents SocialNewsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveMoneyToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DownloadToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents FacebookHomeToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FacebookMessengerToolStripMenuItem As ToolStripMenuItem

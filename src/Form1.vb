@@ -41,10 +41,10 @@ Public Class Form1
 
     End Sub
 
-    Private Sub SocialNewsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SocialNewsToolStripMenuItem.Click
+    Private Sub SaveMoneyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMoneyToolStripMenuItem.Click
 
-        ' This is the "# Save Money" item, despite its name. Process.Start hands the URL to the
-        ' shell, so it opens in the default browser, not in WebBrowser1.
+        ' Process.Start hands the URL to the shell, so it opens in the default browser, not in
+        ' WebBrowser1.
         Process.Start("http://site-c.example")
 
     End Sub
