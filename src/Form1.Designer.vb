@@ -35,7 +35,7 @@ Partial Class Form1
         Me.GamesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CelebritiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacebookLiteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DownloadToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MessengerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveMoneyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -52,7 +52,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.DownloadToolStripMenuItem1, Me.SaveMoneyToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.MessengerToolStripMenuItem, Me.SaveMoneyToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(789, 28)
@@ -120,11 +120,11 @@ Partial Class Form1
         Me.FacebookLiteToolStripMenuItem1.Size = New System.Drawing.Size(175, 26)
         Me.FacebookLiteToolStripMenuItem1.Text = "Facebook Lite"
         '
-        'DownloadToolStripMenuItem1
+        'MessengerToolStripMenuItem
         '
-        Me.DownloadToolStripMenuItem1.Name = "DownloadToolStripMenuItem1"
-        Me.DownloadToolStripMenuItem1.Size = New System.Drawing.Size(106, 24)
-        Me.DownloadToolStripMenuItem1.Text = "Messenger >"
+        Me.MessengerToolStripMenuItem.Name = "MessengerToolStripMenuItem"
+        Me.MessengerToolStripMenuItem.Size = New System.Drawing.Size(106, 24)
+        Me.MessengerToolStripMenuItem.Text = "Messenger >"
         '
         'SaveMoneyToolStripMenuItem
         '
@@ -155,7 +155,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents FacebookToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SaveMoneyToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents DownloadToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MessengerToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FacebookHomeToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FacebookMessengerToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents GroupsToolStripMenuItem As ToolStripMenuItem

@@ -55,10 +55,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This is the "Messenger &gt;" item.
-    ''' </summary>
-    Private Sub DownloadToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DownloadToolStripMenuItem1.Click
+    Private Sub MessengerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MessengerToolStripMenuItem.Click
 
         ' Form2 is the default instance, so repeated clicks reuse one window. After it is closed,
         ' the next access creates a fresh one.
