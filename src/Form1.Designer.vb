@@ -27,7 +27,7 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FacebookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacebookHomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FacebookMessengerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindFriendsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PeopleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PagesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -61,7 +61,7 @@ Partial Class Form1
         '
         'FacebookToolStripMenuItem
         '
-        Me.FacebookToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookHomeToolStripMenuItem, Me.FacebookMessengerToolStripMenuItem, Me.GroupsToolStripMenuItem, Me.PeopleToolStripMenuItem, Me.PagesToolStripMenuItem, Me.PlacesToolStripMenuItem, Me.GamesToolStripMenuItem, Me.CelebritiesToolStripMenuItem, Me.FacebookLiteToolStripMenuItem1})
+        Me.FacebookToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookHomeToolStripMenuItem, Me.FindFriendsToolStripMenuItem, Me.GroupsToolStripMenuItem, Me.PeopleToolStripMenuItem, Me.PagesToolStripMenuItem, Me.PlacesToolStripMenuItem, Me.GamesToolStripMenuItem, Me.CelebritiesToolStripMenuItem, Me.FacebookLiteToolStripMenuItem1})
         Me.FacebookToolStripMenuItem.Name = "FacebookToolStripMenuItem"
         Me.FacebookToolStripMenuItem.Size = New System.Drawing.Size(98, 24)
         Me.FacebookToolStripMenuItem.Text = "< Facebook"
@@ -72,11 +72,11 @@ Partial Class Form1
         Me.FacebookHomeToolStripMenuItem.Size = New System.Drawing.Size(175, 26)
         Me.FacebookHomeToolStripMenuItem.Text = "Home"
         '
-        'FacebookMessengerToolStripMenuItem
+        'FindFriendsToolStripMenuItem
         '
-        Me.FacebookMessengerToolStripMenuItem.Name = "FacebookMessengerToolStripMenuItem"
-        Me.FacebookMessengerToolStripMenuItem.Size = New System.Drawing.Size(175, 26)
-        Me.FacebookMessengerToolStripMenuItem.Text = "Find Friends"
+        Me.FindFriendsToolStripMenuItem.Name = "FindFriendsToolStripMenuItem"
+        Me.FindFriendsToolStripMenuItem.Size = New System.Drawing.Size(175, 26)
+        Me.FindFriendsToolStripMenuItem.Text = "Find Friends"
         '
         'GroupsToolStripMenuItem
         '
@@ -157,7 +157,7 @@ Partial Class Form1
     Friend WithEvents SaveMoneyToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents MessengerToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FacebookHomeToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents FacebookMessengerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FindFriendsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents GroupsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PeopleToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PagesToolStripMenuItem As ToolStripMenuItem

@@ -75,8 +75,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub FacebookMessengerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FacebookMessengerToolStripMenuItem.Click
-        ' This is the "Find Friends" item, despite its name.
+    Private Sub FindFriendsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FindFriendsToolStripMenuItem.Click
         WebBrowser1.Navigate("https://www.facebook.com/find-friends")
 
     End Sub
